@@ -1,0 +1,4 @@
+Partial Class RIxviBex
+    Inherits DevExpress.XtraReports.UI.XtraReport
+
+End Class
