@@ -332,6 +332,7 @@ Public Class IxviBex
 
 
             ErrChk = 12
+            PrecisionText = Fennoren.Web.Help.Helper.GetPrecision4FormatFnc(CInt(PrecisionValue)) 'INC0014126
             ' ROError is NetAmount + OtherDebits - InvoiceAmount - OtherCredits. For example,
             ' 1000 + 10 - 1005 - 5 gives 0, and 1000 + 0 - 999.50 - 0 gives 0.50. Val turns an
             ' empty value into 0.
@@ -414,7 +415,6 @@ Public Class IxviBex
 
 
             ErrChk = 16
-            PrecisionText = Fennoren.Web.Help.Helper.GetPrecision4FormatFnc(CInt(PrecisionValue)) 'INC0014126
 
             Summary = New XRSummary()
             Summary.Func = SummaryFunc.Sum

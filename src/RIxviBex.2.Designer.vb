@@ -5,15 +5,15 @@ Partial Public Class RIxviBex
 
     Private WithEvents XrTable6 As DevExpress.XtraReports.UI.XRTable
     Private WithEvents XrTableRow17 As DevExpress.XtraReports.UI.XRTableRow
-    Private WithEvents CellPCode As DevExpress.XtraReports.UI.XRTableCell
-    Private WithEvents CellPName As DevExpress.XtraReports.UI.XRTableCell
-    Private WithEvents CellQty As DevExpress.XtraReports.UI.XRTableCell
-    Private WithEvents cellUnits As DevExpress.XtraReports.UI.XRTableCell
-    Private WithEvents CellPPrice As DevExpress.XtraReports.UI.XRTableCell
-    Private WithEvents CellPTax As DevExpress.XtraReports.UI.XRTableCell
-    Private WithEvents CellMRP As DevExpress.XtraReports.UI.XRTableCell
-    Private WithEvents CellItemCost As DevExpress.XtraReports.UI.XRTableCell
-    Private WithEvents CellAmt As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents CellPCode As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents CellPName As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents CellQty As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents cellUnits As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents CellPPrice As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents CellPTax As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents CellMRP As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents CellItemCost As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents CellAmt As DevExpress.XtraReports.UI.XRTableCell
     Private WithEvents XrTable3 As DevExpress.XtraReports.UI.XRTable
     Private WithEvents XrTableRow20 As DevExpress.XtraReports.UI.XRTableRow
     Private WithEvents ProductCode As DevExpress.XtraReports.UI.XRTableCell
@@ -28,85 +28,85 @@ Partial Public Class RIxviBex
     Private WithEvents PageFooter As DevExpress.XtraReports.UI.PageFooterBand
     Private WithEvents XrPageInfo1 As DevExpress.XtraReports.UI.XRPageInfo
     Private WithEvents PageNo As DevExpress.XtraReports.UI.XRLabel
-    Private WithEvents XrLabel2 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel2 As DevExpress.XtraReports.UI.XRLabel
     Private WithEvents XrTable2 As DevExpress.XtraReports.UI.XRTable
     Private WithEvents XrTableRow2 As DevExpress.XtraReports.UI.XRTableRow
     Private WithEvents XrTableCell3 As DevExpress.XtraReports.UI.XRTableCell
     Private WithEvents XrLabel3 As DevExpress.XtraReports.UI.XRLabel
-    Private WithEvents lblSupplier As DevExpress.XtraReports.UI.XRLabel
-    Private WithEvents lblSupAddress1 As DevExpress.XtraReports.UI.XRLabel
-    Private WithEvents lblSupAddress2 As DevExpress.XtraReports.UI.XRLabel
-    Private WithEvents lblSupAddress3 As DevExpress.XtraReports.UI.XRLabel
-    Private WithEvents lblSupPhoneNo As DevExpress.XtraReports.UI.XRLabel
-    Private WithEvents lblSupTin As DevExpress.XtraReports.UI.XRLabel
-    Private WithEvents lblSupCst As DevExpress.XtraReports.UI.XRLabel
-    Private WithEvents lblSupCode As DevExpress.XtraReports.UI.XRLabel
-    Private WithEvents lblSupDL As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblSupplier As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblSupAddress1 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblSupAddress2 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblSupAddress3 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblSupPhoneNo As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblSupTin As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblSupCst As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblSupCode As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblSupDL As DevExpress.XtraReports.UI.XRLabel
     Private WithEvents XrTableCell5 As DevExpress.XtraReports.UI.XRTableCell
     Private WithEvents tableInvoice As DevExpress.XtraReports.UI.XRTable
     Private WithEvents XrTableRow3 As DevExpress.XtraReports.UI.XRTableRow
     Private WithEvents CellInvoiceNo As DevExpress.XtraReports.UI.XRTableCell
-    Private WithEvents CellInvDate As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents CellInvDate As DevExpress.XtraReports.UI.XRTableCell
     Private WithEvents XrTableRow5 As DevExpress.XtraReports.UI.XRTableRow
     Private WithEvents XrTableCell10 As DevExpress.XtraReports.UI.XRTableCell
-    Private WithEvents cellDiscount As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents cellDiscount As DevExpress.XtraReports.UI.XRTableCell
     Private WithEvents XrTableRow4 As DevExpress.XtraReports.UI.XRTableRow
     Private WithEvents XrTableCell8 As DevExpress.XtraReports.UI.XRTableCell
-    Private WithEvents CellDebits As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents CellDebits As DevExpress.XtraReports.UI.XRTableCell
     Private WithEvents XrTableRow6 As DevExpress.XtraReports.UI.XRTableRow
     Private WithEvents XrTableCell12 As DevExpress.XtraReports.UI.XRTableCell
-    Private WithEvents cellCredits As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents cellCredits As DevExpress.XtraReports.UI.XRTableCell
     Private WithEvents XrTableRow7 As DevExpress.XtraReports.UI.XRTableRow
     Private WithEvents XrTableCell14 As DevExpress.XtraReports.UI.XRTableCell
-    Private WithEvents cellInvAmt As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents cellInvAmt As DevExpress.XtraReports.UI.XRTableCell
     Private WithEvents XrTableRow8 As DevExpress.XtraReports.UI.XRTableRow
     Private WithEvents XrTableCell16 As DevExpress.XtraReports.UI.XRTableCell
-    Private WithEvents cellGRNAmt As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents cellGRNAmt As DevExpress.XtraReports.UI.XRTableCell
     Private WithEvents XrTableCell4 As DevExpress.XtraReports.UI.XRTableCell
     Private WithEvents tablegrn As DevExpress.XtraReports.UI.XRTable
     Private WithEvents XrTableRow9 As DevExpress.XtraReports.UI.XRTableRow
     Private WithEvents XrTableCell6 As DevExpress.XtraReports.UI.XRTableCell
-    Private WithEvents cellGRNDate As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents cellGRNDate As DevExpress.XtraReports.UI.XRTableCell
     Private WithEvents XrTableRow10 As DevExpress.XtraReports.UI.XRTableRow
     Private WithEvents XrTableCell9 As DevExpress.XtraReports.UI.XRTableCell
-    Private WithEvents cellPodate As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents cellPodate As DevExpress.XtraReports.UI.XRTableCell
     Private WithEvents XrTableRow11 As DevExpress.XtraReports.UI.XRTableRow
     Private WithEvents XrTableCell13 As DevExpress.XtraReports.UI.XRTableCell
-    Private WithEvents cellduedate As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents cellduedate As DevExpress.XtraReports.UI.XRTableCell
     Private WithEvents XrTableRow12 As DevExpress.XtraReports.UI.XRTableRow
     Private WithEvents XrTableCell17 As DevExpress.XtraReports.UI.XRTableCell
-    Private WithEvents cellUser As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents cellUser As DevExpress.XtraReports.UI.XRTableCell
     Private WithEvents XrTableRow13 As DevExpress.XtraReports.UI.XRTableRow
     Private WithEvents XrTableCell19 As DevExpress.XtraReports.UI.XRTableCell
-    Private WithEvents CellTime As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents CellTime As DevExpress.XtraReports.UI.XRTableCell
     Private WithEvents XrTableRow14 As DevExpress.XtraReports.UI.XRTableRow
     Private WithEvents XrTableCell21 As DevExpress.XtraReports.UI.XRTableCell
-    Private WithEvents cellDiffAmt As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents cellDiffAmt As DevExpress.XtraReports.UI.XRTableCell
     Private WithEvents XrTable1 As DevExpress.XtraReports.UI.XRTable
     Private WithEvents XrTableRow1 As DevExpress.XtraReports.UI.XRTableRow
     Private WithEvents XrTableCell1 As DevExpress.XtraReports.UI.XRTableCell
-    Private WithEvents lblsup As DevExpress.XtraReports.UI.XRLabel
-    Private WithEvents lblStoreDLNumber As DevExpress.XtraReports.UI.XRLabel
-    Private WithEvents lblStoreCst As DevExpress.XtraReports.UI.XRLabel
-    Private WithEvents lblStoreTIN As DevExpress.XtraReports.UI.XRLabel
-    Private WithEvents lblHeader As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblsup As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblStoreDLNumber As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblStoreCst As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblStoreTIN As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblHeader As DevExpress.XtraReports.UI.XRLabel
     Private WithEvents XrTable5 As DevExpress.XtraReports.UI.XRTable
     Private WithEvents XrTableRow16 As DevExpress.XtraReports.UI.XRTableRow
     Private WithEvents XrTableCell23 As DevExpress.XtraReports.UI.XRTableCell
-    Private WithEvents CellTotItems As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents CellTotItems As DevExpress.XtraReports.UI.XRTableCell
     Private WithEvents XrTableCell20 As DevExpress.XtraReports.UI.XRTableCell
     Private WithEvents XrTableCell24 As DevExpress.XtraReports.UI.XRTableCell
-    Private WithEvents cellTotQty As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents cellTotQty As DevExpress.XtraReports.UI.XRTableCell
     Private WithEvents XrTableCell26 As DevExpress.XtraReports.UI.XRTableCell
     Private WithEvents CellTotMRP As DevExpress.XtraReports.UI.XRTableCell
     Private WithEvents cellTotItemCost As DevExpress.XtraReports.UI.XRTableCell
-    Private WithEvents CellTotAmt As DevExpress.XtraReports.UI.XRTableCell
-    Private WithEvents TableTaxDetails As DevExpress.XtraReports.UI.XRTable
+    Friend WithEvents CellTotAmt As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents TableTaxDetails As DevExpress.XtraReports.UI.XRTable
     Private WithEvents XrTableRow19 As DevExpress.XtraReports.UI.XRTableRow
-    Private WithEvents CellTaxRate1 As DevExpress.XtraReports.UI.XRTableCell
-    Private WithEvents CellPValue1 As DevExpress.XtraReports.UI.XRTableCell
-    Private WithEvents CellTaxAmt1 As DevExpress.XtraReports.UI.XRTableCell
-    Private WithEvents CellTotal1 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents CellTaxRate1 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents CellPValue1 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents CellTaxAmt1 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents CellTotal1 As DevExpress.XtraReports.UI.XRTableCell
     Private WithEvents XrTable7 As DevExpress.XtraReports.UI.XRTable
     Private WithEvents XrTableRow18 As DevExpress.XtraReports.UI.XRTableRow
     Private WithEvents XrTableCell25 As DevExpress.XtraReports.UI.XRTableCell
