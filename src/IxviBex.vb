@@ -342,12 +342,12 @@ Public Class IxviBex
             CType(ObjPBPrint.cellDiffAmt, XRControl).Text = Format(ROError, PrecisionText)
             CType(ObjPBPrint.cellUser, XRControl).Text = " " + CType(ds1.Tables(0).Rows(0).Item("UserName"), String)
 
-            If ds1.Tables(0).Rows(0).Item("OtherCredits") > 0 Then
+            If Val(ds1.Tables(0).Rows(0).Item("OtherCredits")) > 0 Then
                 CType(ObjPBPrint.cellCredits, XRControl).Text = CType(ds1.Tables(0).Rows(0).Item("OtherCredits"), String)
             Else
                 CType(ObjPBPrint.cellCredits, XRControl).Text = ""
             End If
-            If ds1.Tables(0).Rows(0).Item("OtherDebits") > 0 Then
+            If Val(ds1.Tables(0).Rows(0).Item("OtherDebits")) > 0 Then
                 CType(ObjPBPrint.CellDebits, XRControl).Text = CType(ds1.Tables(0).Rows(0).Item("OtherDebits"), String)
             Else
                 CType(ObjPBPrint.CellDebits, XRControl).Text = ""
@@ -377,7 +377,7 @@ Public Class IxviBex
             ' GRNSeries and GRNNumber are both strings from the XML, so + joins them as text.
             CType(ObjPBPrint.cellGRNDate, XRControl).Text = ds1.Tables(0).Rows(0).Item("GRNSeries") + ds1.Tables(0).Rows(0).Item("GRNNumber") + " / " + DateString
 
-            If (ds1.Tables(0).Rows(0).Item("DiscountPercentage") Or ds1.Tables(0).Rows(0).Item("DiscountAmount")) > 0 Then
+            If Val(ds1.Tables(0).Rows(0).Item("DiscountPercentage")) > 0 Or Val(ds1.Tables(0).Rows(0).Item("DiscountAmount")) > 0 Then
                 CType(ObjPBPrint.cellDiscount, XRControl).Text = ds1.Tables(0).Rows(0).Item("DiscountPercentage") & " / " & ds1.Tables(0).Rows(0).Item("DiscountAmount")
             Else
                 CType(ObjPBPrint.cellDiscount, XRControl).Text = ""

@@ -179,6 +179,12 @@ Public Class CreatePrintTests
         Assert.Equal("2.00", report.cellDiffAmt.Text)
         Assert.Equal("10.00", report.CellDebits.Text)
         Assert.Equal("3.00", report.cellCredits.Text)
+
+        Exec("UPDATE GRNHeader SET OtherDebits = NULL, OtherCredits = NULL WHERE StoreCode = 9109")
+        report = Print(9109)
+        Assert.Equal("-5.00", report.cellDiffAmt.Text)
+        Assert.Equal("", report.CellDebits.Text)
+        Assert.Equal("", report.cellCredits.Text)
     End Sub
 
     <Fact()>

@@ -6,9 +6,10 @@ Namespace Fennoren.Web.Util4InvoicePrint
 
     Public Class InvoicePrintHelper
 
-        ' Dates as dd/MM/yyyy text, "" for an absent due date, PO number or PO date.
+        ' Dates as dd/MM/yyyy text, "" for absent other debits or credits, due date, PO number or PO date.
         Private Const HeaderSql As String = "SELECT TransactionValidity AS ""TransactionValidity"", SupplierCode AS ""SupplierCode"",
- NetAmount AS ""NetAmount"", InvoiceAmount AS ""InvoiceAmount"", OtherDebits AS ""OtherDebits"", OtherCredits AS ""OtherCredits"",
+ NetAmount AS ""NetAmount"", InvoiceAmount AS ""InvoiceAmount"", COALESCE(OtherDebits::text, '') AS ""OtherDebits"",
+ COALESCE(OtherCredits::text, '') AS ""OtherCredits"",
  UserName AS ""UserName"", COALESCE(to_char(DueDate, 'DD/MM/YYYY'), '') AS ""DueDate"", to_char(GRNTime, 'HH24:MI') AS ""GRNTime"",
  InvoiceNumber AS ""InvoiceNumber"", to_char(InvoiceDate, 'DD/MM/YYYY') AS ""InvoiceDate"", to_char(GRNDate, 'DD/MM/YYYY') AS ""GRNDate"",
  GRNSeries AS ""GRNSeries"", GRNNumber AS ""GRNNumber"", DiscountPercentage AS ""DiscountPercentage"", DiscountAmount AS ""DiscountAmount"",
