@@ -1,4 +1,0 @@
-Partial Class RIxviBex
-    Inherits DevExpress.XtraReports.UI.XtraReport
-
-End Class
