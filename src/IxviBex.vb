@@ -144,16 +144,16 @@ Public Class IxviBex
             ' ReadXml without a schema gives string columns, so these expression columns
             ' convert TotalAmount and TotalTax to Double before Gross subtracts them. For
             ' example, TotalAmount 112 and TotalTax 12 give Gross 100.
-            ds2.Tables(0).Columns.Add("TotalAmount1", System.Type.[GetType]("System.Double"), "TotalAmount")
-            ds2.Tables(0).Columns.Add("TotalTax1", System.Type.[GetType]("System.Double"), "TotalTax")
-            ds2.Tables(0).Columns.Add("Gross", System.Type.[GetType]("System.Double"), "TotalAmount1-TotalTax1")
+            ds2.Tables(0).Columns.Add("TotalAmount1", GetType(Double), "TotalAmount")
+            ds2.Tables(0).Columns.Add("TotalTax1", GetType(Double), "TotalTax")
+            ds2.Tables(0).Columns.Add("Gross", GetType(Double), "TotalAmount1-TotalTax1")
 
             Dim strbldr As New StringBuilder
 
             ' A TransactionValidity of 1 marks the GRN cancelled and overrides the title for
             ' every Print_Type and TransID.
             If Val(ds1.Tables(0).Rows(0).Item("TransactionValidity")) = 1 Then  'For Cancelling GRN
-                CType(ObjPBPrint.XrLabel2, XRControl).Text = " GRN-Cancelled"
+                ObjPBPrint.XrLabel2.Text = " GRN-Cancelled"
 
             ElseIf Print_Type = "InvoiceCopy" Then
                 ' TransID 3, 37 and 4 select the GRN, temporary GRN and purchase return
@@ -162,21 +162,21 @@ Public Class IxviBex
                     If InvPHM1 <> "" Then
                         ' The custom header and "Copy" are joined with no space, so the option
                         ' value must carry its own trailing space if one is wanted.
-                        CType(ObjPBPrint.XrLabel2, XRControl).Text = InvPHM1 & "Copy"   'BugId:11693,11696
+                        ObjPBPrint.XrLabel2.Text = InvPHM1 & "Copy"   'BugId:11693,11696
                     Else
-                        CType(ObjPBPrint.XrLabel2, XRControl).Text = " GRN Copy"
+                        ObjPBPrint.XrLabel2.Text = " GRN Copy"
                     End If
                 ElseIf intTranid = 37 Then
                     If InvPHM1 <> "" Then
-                        CType(ObjPBPrint.XrLabel2, XRControl).Text = "TEMP. " & InvPHM1 & "Copy"   'BugId:11693,11696
+                        ObjPBPrint.XrLabel2.Text = "TEMP. " & InvPHM1 & "Copy"   'BugId:11693,11696
                     Else
-                        CType(ObjPBPrint.XrLabel2, XRControl).Text = "TEMP. GRN Copy"
+                        ObjPBPrint.XrLabel2.Text = "TEMP. GRN Copy"
                     End If
                 ElseIf intTranid = 4 Then
                     If PurRetPHM <> "" Then   'BugId:13168
-                        CType(ObjPBPrint.XrLabel2, XRControl).Text = PurRetPHM & "Copy"
+                        ObjPBPrint.XrLabel2.Text = PurRetPHM & "Copy"
                     Else
-                        CType(ObjPBPrint.XrLabel2, XRControl).Text = " Purchase Return Copy"
+                        ObjPBPrint.XrLabel2.Text = " Purchase Return Copy"
                     End If
                 End If
 
@@ -184,21 +184,21 @@ Public Class IxviBex
 
                 If intTranid = 3 Then
                     If InvPHM1 <> "" Then
-                        CType(ObjPBPrint.XrLabel2, XRControl).Text = InvPHM1  'BugId:11693,11696
+                        ObjPBPrint.XrLabel2.Text = InvPHM1  'BugId:11693,11696
                     Else
-                        CType(ObjPBPrint.XrLabel2, XRControl).Text = "GRN"
+                        ObjPBPrint.XrLabel2.Text = "GRN"
                     End If
                 ElseIf intTranid = 37 Then
                     If InvPHM1 <> "" Then
-                        CType(ObjPBPrint.XrLabel2, XRControl).Text = "TEMP. " & InvPHM1  'BugId:11693,11696
+                        ObjPBPrint.XrLabel2.Text = "TEMP. " & InvPHM1  'BugId:11693,11696
                     Else
-                        CType(ObjPBPrint.XrLabel2, XRControl).Text = "TEMP. GRN"
+                        ObjPBPrint.XrLabel2.Text = "TEMP. GRN"
                     End If
                 ElseIf intTranid = 4 Then
                     If PurRetPHM <> "" Then   'BugId:13168
-                        CType(ObjPBPrint.XrLabel2, XRControl).Text = PurRetPHM
+                        ObjPBPrint.XrLabel2.Text = PurRetPHM
                     Else
-                        CType(ObjPBPrint.XrLabel2, XRControl).Text = "Purchase Return"
+                        ObjPBPrint.XrLabel2.Text = "Purchase Return"
                     End If
                 End If
             End If
@@ -244,30 +244,30 @@ Public Class IxviBex
                 strbldr.Append("Phone : " & StoreNode.Attributes("LandLine").Value)
             End If
 
-            CType(ObjPBPrint.lblHeader, XRControl).Text = strbldr.ToString
+            ObjPBPrint.lblHeader.Text = strbldr.ToString
 
             If StoreNode.Attributes("StoreBrandName").Value <> "" Then
-                CType(ObjPBPrint.lblsup, XRControl).Text = StoreNode.Attributes("StoreBrandName").Value
+                ObjPBPrint.lblsup.Text = StoreNode.Attributes("StoreBrandName").Value
             Else
                 ' With no brand name set, the client name from setup is printed instead.
-                CType(ObjPBPrint.lblsup, XRControl).Text = Fennoren.Shopaid.Data4Sql.Setup.GetClientName(Con)
+                ObjPBPrint.lblsup.Text = Fennoren.Shopaid.Data4Sql.Setup.GetClientName(Con)
             End If
 
             ErrChk = 8
             If StoreNode.Attributes("DLNumber").Value <> "" Then
-                CType(ObjPBPrint.lblStoreDLNumber, XRControl).Text = "DL No    " & StoreNode.Attributes("DLNumber").Value
+                ObjPBPrint.lblStoreDLNumber.Text = "DL No    " & StoreNode.Attributes("DLNumber").Value
             Else
-                CType(ObjPBPrint.lblStoreDLNumber, XRControl).Text = ""
+                ObjPBPrint.lblStoreDLNumber.Text = ""
             End If
             If StoreNode.Attributes("TINNumber").Value <> "" Then
-                CType(ObjPBPrint.lblStoreTIN, XRControl).Text = "TIN No  " & StoreNode.Attributes("TINNumber").Value
+                ObjPBPrint.lblStoreTIN.Text = "TIN No  " & StoreNode.Attributes("TINNumber").Value
             Else
-                CType(ObjPBPrint.lblStoreTIN, XRControl).Text = ""
+                ObjPBPrint.lblStoreTIN.Text = ""
             End If
             If StoreNode.Attributes("CSTNumber").Value <> "" Then
-                CType(ObjPBPrint.lblStoreCst, XRControl).Text = "CST No  " & StoreNode.Attributes("CSTNumber").Value
+                ObjPBPrint.lblStoreCst.Text = "CST No  " & StoreNode.Attributes("CSTNumber").Value
             Else
-                CType(ObjPBPrint.lblStoreCst, XRControl).Text = ""
+                ObjPBPrint.lblStoreCst.Text = ""
             End If
 
             ErrChk = 9
@@ -284,50 +284,50 @@ Public Class IxviBex
             SupplierNode = SupplierXML.SelectSingleNode("//SupplierDetails/Supplier")
 
 
-            CType(ObjPBPrint.lblSupplier, XRControl).Text = SupplierNode.Attributes("SupplierName").Value
+            ObjPBPrint.lblSupplier.Text = SupplierNode.Attributes("SupplierName").Value
             If SupplierNode.Attributes("SPAddress1").Value <> String.Empty Then
-                CType(ObjPBPrint.lblSupAddress1, XRControl).Text = SupplierNode.Attributes("SPAddress1").Value
+                ObjPBPrint.lblSupAddress1.Text = SupplierNode.Attributes("SPAddress1").Value
             Else
-                CType(ObjPBPrint.lblSupAddress1, XRControl).Text = ""
+                ObjPBPrint.lblSupAddress1.Text = ""
             End If
             ErrChk = 10
             If SupplierNode.Attributes("SPAddress2").Value <> String.Empty Then
-                CType(ObjPBPrint.lblSupAddress2, XRControl).Text = SupplierNode.Attributes("SPAddress2").Value
+                ObjPBPrint.lblSupAddress2.Text = SupplierNode.Attributes("SPAddress2").Value
             Else
-                CType(ObjPBPrint.lblSupAddress2, XRControl).Text = ""
+                ObjPBPrint.lblSupAddress2.Text = ""
             End If
             If SupplierNode.Attributes("SPAddress3").Value <> String.Empty Then
-                CType(ObjPBPrint.lblSupAddress3, XRControl).Text = " " & SupplierNode.Attributes("SPAddress3").Value
+                ObjPBPrint.lblSupAddress3.Text = " " & SupplierNode.Attributes("SPAddress3").Value
             Else
-                CType(ObjPBPrint.lblSupAddress3, XRControl).Text = ""
+                ObjPBPrint.lblSupAddress3.Text = ""
             End If
 
-            CType(ObjPBPrint.lblSupCode, XRControl).Text = " Supp Code  " & SupplierNode.Attributes("SupplierCode").Value
+            ObjPBPrint.lblSupCode.Text = " Supp Code  " & SupplierNode.Attributes("SupplierCode").Value
 
             If SupplierNode.Attributes("TDCSTNumber").Value <> "" Then
-                CType(ObjPBPrint.lblSupCst, XRControl).Text = " CST No       " & SupplierNode.Attributes("TDCSTNumber").Value  'INC0015923
+                ObjPBPrint.lblSupCst.Text = " CST No       " & SupplierNode.Attributes("TDCSTNumber").Value  'INC0015923
             Else
-                CType(ObjPBPrint.lblSupCst, XRControl).Text = ""  'INC0015923
+                ObjPBPrint.lblSupCst.Text = ""  'INC0015923
             End If
             If SupplierNode.Attributes("TDTINNumber").Value <> "" Then
-                CType(ObjPBPrint.lblSupTin, XRControl).Text = " TIN No       " & SupplierNode.Attributes("TDTINNumber").Value   'INC0015923
+                ObjPBPrint.lblSupTin.Text = " TIN No       " & SupplierNode.Attributes("TDTINNumber").Value   'INC0015923
             Else
-                CType(ObjPBPrint.lblSupTin, XRControl).Text = ""
+                ObjPBPrint.lblSupTin.Text = ""
             End If
             If SupplierNode.Attributes("TDDLNumber").Value <> "" Then
-                CType(ObjPBPrint.lblSupDL, XRControl).Text = " DL.No         " & SupplierNode.Attributes("TDDLNumber").Value   'INC0015923
+                ObjPBPrint.lblSupDL.Text = " DL.No         " & SupplierNode.Attributes("TDDLNumber").Value   'INC0015923
             Else
-                CType(ObjPBPrint.lblSupDL, XRControl).Text = ""
+                ObjPBPrint.lblSupDL.Text = ""
             End If
             ErrChk = 11
             ' The landline is preferred, and the mobile number is used only when the landline
             ' is empty.
             If SupplierNode.Attributes("SPLandLine").Value <> "" Then
-                CType(ObjPBPrint.lblSupPhoneNo, XRControl).Text = " Phone No   " & SupplierNode.Attributes("SPLandLine").Value
+                ObjPBPrint.lblSupPhoneNo.Text = " Phone No   " & SupplierNode.Attributes("SPLandLine").Value
             ElseIf SupplierNode.Attributes("SPMobile").Value <> "" Then  'BugID 8013
-                CType(ObjPBPrint.lblSupPhoneNo, XRControl).Text = " Phone No   " & SupplierNode.Attributes("SPMobile").Value
+                ObjPBPrint.lblSupPhoneNo.Text = " Phone No   " & SupplierNode.Attributes("SPMobile").Value
             Else
-                CType(ObjPBPrint.lblSupPhoneNo, XRControl).Text = ""
+                ObjPBPrint.lblSupPhoneNo.Text = ""
             End If
 
 
@@ -337,20 +337,20 @@ Public Class IxviBex
             ' 1000 + 10 - 1005 - 5 gives 0, and 1000 + 0 - 999.50 - 0 gives 0.50. Val turns an
             ' empty value into 0.
             ROError = Val(ds1.Tables(0).Rows(0).Item("NetAmount")) + Val(ds1.Tables(0).Rows(0).Item("OtherDebits")) - Val(ds1.Tables(0).Rows(0).Item("InvoiceAmount")) - Val(ds1.Tables(0).Rows(0).Item("OtherCredits"))
-            CType(ObjPBPrint.cellInvAmt, XRControl).Text = CType(ds1.Tables(0).Rows(0).Item("InvoiceAmount"), String)
-            CType(ObjPBPrint.cellGRNAmt, XRControl).Text = CType(ds1.Tables(0).Rows(0).Item("NetAmount"), String)
-            CType(ObjPBPrint.cellDiffAmt, XRControl).Text = Format(ROError, PrecisionText)
-            CType(ObjPBPrint.cellUser, XRControl).Text = " " + CType(ds1.Tables(0).Rows(0).Item("UserName"), String)
+            ObjPBPrint.cellInvAmt.Text = CType(ds1.Tables(0).Rows(0).Item("InvoiceAmount"), String)
+            ObjPBPrint.cellGRNAmt.Text = CType(ds1.Tables(0).Rows(0).Item("NetAmount"), String)
+            ObjPBPrint.cellDiffAmt.Text = Format(ROError, PrecisionText)
+            ObjPBPrint.cellUser.Text = " " + CType(ds1.Tables(0).Rows(0).Item("UserName"), String)
 
             If Val(ds1.Tables(0).Rows(0).Item("OtherCredits")) > 0 Then
-                CType(ObjPBPrint.cellCredits, XRControl).Text = CType(ds1.Tables(0).Rows(0).Item("OtherCredits"), String)
+                ObjPBPrint.cellCredits.Text = CType(ds1.Tables(0).Rows(0).Item("OtherCredits"), String)
             Else
-                CType(ObjPBPrint.cellCredits, XRControl).Text = ""
+                ObjPBPrint.cellCredits.Text = ""
             End If
             If Val(ds1.Tables(0).Rows(0).Item("OtherDebits")) > 0 Then
-                CType(ObjPBPrint.CellDebits, XRControl).Text = CType(ds1.Tables(0).Rows(0).Item("OtherDebits"), String)
+                ObjPBPrint.CellDebits.Text = CType(ds1.Tables(0).Rows(0).Item("OtherDebits"), String)
             Else
-                CType(ObjPBPrint.CellDebits, XRControl).Text = ""
+                ObjPBPrint.CellDebits.Text = ""
             End If
 
             ErrChk = 12
@@ -361,57 +361,57 @@ Public Class IxviBex
             If ds1.Tables(0).Rows(0).Item("DueDate") <> "" Then
                 SplitLength = CType(ds1.Tables(0).Rows(0).Item("DueDate"), String).Split("/")
                 DateString = SplitLength(0) + "-" + SplitLength(1) + "-" + SplitLength(2)
-                CType(ObjPBPrint.cellduedate, XRControl).Text = " " & DateString
+                ObjPBPrint.cellduedate.Text = " " & DateString
             End If
-            CType(ObjPBPrint.CellTime, XRControl).Text = " " + CType(ds1.Tables(0).Rows(0).Item("GRNTime"), String)
+            ObjPBPrint.CellTime.Text = " " + CType(ds1.Tables(0).Rows(0).Item("GRNTime"), String)
 
 
             ' InvoiceDate and GRNDate are not checked for empty and must always be present.
             SplitLength = CType(ds1.Tables(0).Rows(0).Item("InvoiceDate"), String).Split("/")
             DateString = SplitLength(0) + "-" + SplitLength(1) + "-" + SplitLength(2)
-            CType(ObjPBPrint.CellInvDate, XRControl).Text = " " + ds1.Tables(0).Rows(0).Item("InvoiceNumber") + " / " + DateString
+            ObjPBPrint.CellInvDate.Text = " " + ds1.Tables(0).Rows(0).Item("InvoiceNumber") + " / " + DateString
 
             ErrChk = 13
             SplitLength = CType(ds1.Tables(0).Rows(0).Item("GRNDate"), String).Split("/")
             DateString = SplitLength(0) + "-" + SplitLength(1) + "-" + SplitLength(2)
             ' GRNSeries and GRNNumber are both strings from the XML, so + joins them as text.
-            CType(ObjPBPrint.cellGRNDate, XRControl).Text = ds1.Tables(0).Rows(0).Item("GRNSeries") + ds1.Tables(0).Rows(0).Item("GRNNumber") + " / " + DateString
+            ObjPBPrint.cellGRNDate.Text = ds1.Tables(0).Rows(0).Item("GRNSeries") + ds1.Tables(0).Rows(0).Item("GRNNumber") + " / " + DateString
 
             If Val(ds1.Tables(0).Rows(0).Item("DiscountPercentage")) > 0 Or Val(ds1.Tables(0).Rows(0).Item("DiscountAmount")) > 0 Then
-                CType(ObjPBPrint.cellDiscount, XRControl).Text = ds1.Tables(0).Rows(0).Item("DiscountPercentage") & " / " & ds1.Tables(0).Rows(0).Item("DiscountAmount")
+                ObjPBPrint.cellDiscount.Text = ds1.Tables(0).Rows(0).Item("DiscountPercentage") & " / " & ds1.Tables(0).Rows(0).Item("DiscountAmount")
             Else
-                CType(ObjPBPrint.cellDiscount, XRControl).Text = ""
+                ObjPBPrint.cellDiscount.Text = ""
             End If
             ' PODate is read only when PONumber is not empty.
             If ds1.Tables(0).Rows(0).Item("PONumber") <> "" Then
                 SplitLength = CType(ds1.Tables(0).Rows(0).Item("PODate"), String).Split("/")
                 DateString = SplitLength(0) + "-" + SplitLength(1) + "-" + SplitLength(2)
-                CType(ObjPBPrint.cellPodate, XRControl).Text = " " + ds1.Tables(0).Rows(0).Item("PONumber") + "  /  " + DateString
+                ObjPBPrint.cellPodate.Text = " " + ds1.Tables(0).Rows(0).Item("PONumber") + "  /  " + DateString
             End If
             ErrChk = 14
 
 
             'Binding of Grid values with Data 
-            TryCast(ObjPBPrint, XtraReportBase).DataSource = ds2
-            TryCast(ObjPBPrint, XtraReportBase).DataMember = "Products"
+            ObjPBPrint.DataSource = ds2
+            ObjPBPrint.DataMember = "Products"
             ' RowCount is taken before the blank padding rows are added.
             RowCount = ds2.Tables(0).Rows.Count
-            CType(ObjPBPrint.CellPCode, XRControl).DataBindings.Add("Text", ds2, "Products.ProductCode")
-            CType(ObjPBPrint.CellPName, XRControl).DataBindings.Add("Text", ds2, "Products.ProductName")
-            CType(ObjPBPrint.CellQty, XRControl).DataBindings.Add("Text", ds2, "Products.StockReceivedNew")
-            CType(ObjPBPrint.CellUnits, XRControl).DataBindings.Add("Text", ds2, "Products.Units")
+            ObjPBPrint.CellPCode.DataBindings.Add("Text", ds2, "Products.ProductCode")
+            ObjPBPrint.CellPName.DataBindings.Add("Text", ds2, "Products.ProductName")
+            ObjPBPrint.CellQty.DataBindings.Add("Text", ds2, "Products.StockReceivedNew")
+            ObjPBPrint.CellUnits.DataBindings.Add("Text", ds2, "Products.Units")
             ErrChk = 15
-            CType(ObjPBPrint.CellPPrice, XRControl).DataBindings.Add("Text", ds2, "Products.PurchasePrice")
-            CType(ObjPBPrint.CellPTax, XRControl).DataBindings.Add("Text", ds2, "Products.PTax")
-            CType(ObjPBPrint.CellMRP, XRControl).DataBindings.Add("Text", ds2, "Products.MRP")
+            ObjPBPrint.CellPPrice.DataBindings.Add("Text", ds2, "Products.PurchasePrice")
+            ObjPBPrint.CellPTax.DataBindings.Add("Text", ds2, "Products.PTax")
+            ObjPBPrint.CellMRP.DataBindings.Add("Text", ds2, "Products.MRP")
 
             'BugID 8013
-            CType(ObjPBPrint.CellItemCost, XRControl).DataBindings.Add("Text", ds2, "Products.STax")
-            CType(ObjPBPrint.CellAmt, XRControl).DataBindings.Add("Text", ds2, "Products.Amount")
+            ObjPBPrint.CellItemCost.DataBindings.Add("Text", ds2, "Products.STax")
+            ObjPBPrint.CellAmt.DataBindings.Add("Text", ds2, "Products.Amount")
 
-            CType(ObjPBPrint.CellTotItems, XRControl).Text = CType(ds1.Tables(0).Rows(0).Item("TotalItems"), String)
-            CType(ObjPBPrint.cellTotQty, XRControl).Text = CType(ds1.Tables(0).Rows(0).Item("TotalQuantity"), String)
-            CType(ObjPBPrint.CellTotAmt, XRControl).Text = CType(ds1.Tables(0).Rows(0).Item("GrossAmount"), String)
+            ObjPBPrint.CellTotItems.Text = CType(ds1.Tables(0).Rows(0).Item("TotalItems"), String)
+            ObjPBPrint.cellTotQty.Text = CType(ds1.Tables(0).Rows(0).Item("TotalQuantity"), String)
+            ObjPBPrint.CellTotAmt.Text = CType(ds1.Tables(0).Rows(0).Item("GrossAmount"), String)
 
 
             ErrChk = 16
@@ -423,10 +423,10 @@ Public Class IxviBex
 
             ErrChk = 17
             Dim Taxtable_New As New DataTable("TaxTable")
-            Taxtable_New.Columns.Add(New DataColumn("TaxDesc", System.Type.[GetType]("System.String")))
-            Taxtable_New.Columns.Add(New DataColumn("TaxAmt", System.Type.[GetType]("System.Decimal")))
-            Taxtable_New.Columns.Add(New DataColumn("GrossAmount", System.Type.[GetType]("System.Decimal")))
-            Taxtable_New.Columns.Add(New DataColumn("TotalAmount", System.Type.[GetType]("System.Decimal")))
+            Taxtable_New.Columns.Add(New DataColumn("TaxDesc", GetType(String)))
+            Taxtable_New.Columns.Add(New DataColumn("TaxAmt", GetType(Decimal)))
+            Taxtable_New.Columns.Add(New DataColumn("GrossAmount", GetType(Decimal)))
+            Taxtable_New.Columns.Add(New DataColumn("TotalAmount", GetType(Decimal)))
             ' TaxDesc is the key, so Rows.Find collects every line with the same PTax text
             ' into one row. Keys compare as text, so "5" and "5.00" form two separate rows.
             PrimaryKey(0) = Taxtable_New.Columns("TaxDesc")
@@ -479,16 +479,16 @@ Public Class IxviBex
                 Select Case (i + 1)
                     Case 1
 
-                        CType(ObjPBPrint.CellTaxRate1, XRControl).Text = CType(RowTax("TaxDesc"), String)
+                        ObjPBPrint.CellTaxRate1.Text = CType(RowTax("TaxDesc"), String)
                         If Val(RowTax("TaxAmt")) <> 0 Then
-                            CType(ObjPBPrint.CellTaxAmt1, XRControl).Text = Format(Val(RowTax("TaxAmt")), PrecisionText)
+                            ObjPBPrint.CellTaxAmt1.Text = Format(Val(RowTax("TaxAmt")), PrecisionText)
                         Else
                             ' Only the first rate prints a zero tax as the literal "0.00".
                             ' Added rows always go through Format with PrecisionText.
-                            CType(ObjPBPrint.CellTaxAmt1, XRControl).Text = "0.00"
+                            ObjPBPrint.CellTaxAmt1.Text = "0.00"
                         End If
-                        CType(ObjPBPrint.CellTotal1, XRControl).Text = Format(Val(RowTax("TotalAmount")), PrecisionText)
-                        CType(ObjPBPrint.CellPValue1, XRControl).Text = Format(Val(RowTax("GrossAmount")), PrecisionText)
+                        ObjPBPrint.CellTotal1.Text = Format(Val(RowTax("TotalAmount")), PrecisionText)
+                        ObjPBPrint.CellPValue1.Text = Format(Val(RowTax("GrossAmount")), PrecisionText)
 
 
                     Case Else
@@ -532,7 +532,7 @@ Public Class IxviBex
                         cellrow.Text = Format(Val(RowTax("TotalAmount")), PrecisionText)  ''Total Amount
                         cellrow.Borders = (BorderSide.Right Or BorderSide.Bottom)
                         objrow.Cells.Add(cellrow)
-                        CType(ObjPBPrint.TableTaxDetails.Rows, XRControlCollection).Add(objrow)
+                        ObjPBPrint.TableTaxDetails.Rows.Add(objrow)
                 End Select
             Next
             ErrChk = 20
