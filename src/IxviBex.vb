@@ -80,8 +80,6 @@ Public Class IxviBex
             ht.Add("gNumber", Print_TransactionNumber)
             ht.Add("SCode", Print_StoreCode)
 
-            Dim TINumber As String = Print_TransactionSeries & Print_TransactionNumber
-
             ErrChk = 3
             Dim Header As String
             ' isTempGRN switches both the header and the detail query to the temporary
@@ -433,20 +431,14 @@ Public Class IxviBex
             Taxtable_New.PrimaryKey = PrimaryKey
             ErrStr = Fennoren.Web.Help.Helper.GetPrecision4Trans
 
-            Dim TotalTax, TaxAmt, GrossAmt As Double
-
             ErrChk = 18
             For Each drDetails As DataRow In ds2.Tables(0).Rows
                 Row1 = Taxtable_New.Rows.Find(drDetails("PTax"))
                 If Not (Row1 Is Nothing) Then
                     ' Row1(1), Row1(2) and Row1(3) are TaxAmt, GrossAmount and TotalAmount by
                     ' position, so the Columns.Add order above must not change.
-                    TotalTax = Val(Row1(1))
-                    TaxAmt = Val(Row1(2))
-                    GrossAmt = Val(Row1(3))
-
-                    Row1(1) = Val(TotalTax) + Val(drDetails("TotalTax"))
-                    Row1(2) = Val(TaxAmt) + Val(drDetails("Gross"))
+                    Row1(1) = Val(Row1(1)) + Val(drDetails("TotalTax"))
+                    Row1(2) = Val(Row1(2)) + Val(drDetails("Gross"))
                     ' TotalAmount is rebuilt from the running sums on every line rather than
                     ' added to. For example, two lines at one rate with tax 6 and 6 and gross
                     ' 50 and 50 give TaxAmt 12, GrossAmount 100 and TotalAmount 112.
@@ -467,9 +459,7 @@ Public Class IxviBex
 
 
             ErrChk = 19
-            Dim FontName As String = "Tahoma"
-            Dim FontSize As Integer = 8
-            Dim TaxFont As Font = New Font(FontName, FontSize, FontStyle.Regular)
+            Dim TaxFont As Font = New Font("Tahoma", 8, FontStyle.Regular)
             Dim i As Integer
             ' The first tax rate fills the designer cells (CellTaxRate1 and the rest). Each
             ' further rate appends a new row to TableTaxDetails, in the order the rate first
