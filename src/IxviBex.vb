@@ -52,10 +52,10 @@ Public Class IxviBex
 
         Dim ErrChk As String
         Dim RowCount As Integer
-        Dim SplitLength() As String
+        Dim DateParts() As String
         Dim ROError As Double = 0
         Dim ht As Hashtable
-        Dim ErrStr As String
+        Dim TransPrecisionText As String
         Dim PrimaryKey(1) As DataColumn
         Dim Row1 As DataRow
         Dim DateString As String
@@ -357,21 +357,21 @@ Public Class IxviBex
             ' Dates must have three slash-separated parts: "a/b/c" becomes "a-b-c" with the
             ' order kept, and fewer parts throw.
             If ds1.Tables(0).Rows(0).Item("DueDate") <> "" Then
-                SplitLength = CType(ds1.Tables(0).Rows(0).Item("DueDate"), String).Split("/")
-                DateString = SplitLength(0) + "-" + SplitLength(1) + "-" + SplitLength(2)
+                DateParts = CType(ds1.Tables(0).Rows(0).Item("DueDate"), String).Split("/")
+                DateString = DateParts(0) + "-" + DateParts(1) + "-" + DateParts(2)
                 ObjPBPrint.cellduedate.Text = " " & DateString
             End If
             ObjPBPrint.CellTime.Text = " " + CType(ds1.Tables(0).Rows(0).Item("GRNTime"), String)
 
 
             ' InvoiceDate and GRNDate are not checked for empty and must always be present.
-            SplitLength = CType(ds1.Tables(0).Rows(0).Item("InvoiceDate"), String).Split("/")
-            DateString = SplitLength(0) + "-" + SplitLength(1) + "-" + SplitLength(2)
+            DateParts = CType(ds1.Tables(0).Rows(0).Item("InvoiceDate"), String).Split("/")
+            DateString = DateParts(0) + "-" + DateParts(1) + "-" + DateParts(2)
             ObjPBPrint.CellInvDate.Text = " " + ds1.Tables(0).Rows(0).Item("InvoiceNumber") + " / " + DateString
 
             ErrChk = 13
-            SplitLength = CType(ds1.Tables(0).Rows(0).Item("GRNDate"), String).Split("/")
-            DateString = SplitLength(0) + "-" + SplitLength(1) + "-" + SplitLength(2)
+            DateParts = CType(ds1.Tables(0).Rows(0).Item("GRNDate"), String).Split("/")
+            DateString = DateParts(0) + "-" + DateParts(1) + "-" + DateParts(2)
             ' GRNSeries and GRNNumber are both strings from the XML, so + joins them as text.
             ObjPBPrint.cellGRNDate.Text = ds1.Tables(0).Rows(0).Item("GRNSeries") + ds1.Tables(0).Rows(0).Item("GRNNumber") + " / " + DateString
 
@@ -382,8 +382,8 @@ Public Class IxviBex
             End If
             ' PODate is read only when PONumber is not empty.
             If ds1.Tables(0).Rows(0).Item("PONumber") <> "" Then
-                SplitLength = CType(ds1.Tables(0).Rows(0).Item("PODate"), String).Split("/")
-                DateString = SplitLength(0) + "-" + SplitLength(1) + "-" + SplitLength(2)
+                DateParts = CType(ds1.Tables(0).Rows(0).Item("PODate"), String).Split("/")
+                DateString = DateParts(0) + "-" + DateParts(1) + "-" + DateParts(2)
                 ObjPBPrint.cellPodate.Text = " " + ds1.Tables(0).Rows(0).Item("PONumber") + "  /  " + DateString
             End If
             ErrChk = 14
@@ -429,7 +429,7 @@ Public Class IxviBex
             ' into one row. Keys compare as text, so "5" and "5.00" form two separate rows.
             PrimaryKey(0) = Taxtable_New.Columns("TaxDesc")
             Taxtable_New.PrimaryKey = PrimaryKey
-            ErrStr = Fennoren.Web.Help.Helper.GetPrecision4Trans
+            TransPrecisionText = Fennoren.Web.Help.Helper.GetPrecision4Trans
 
             ErrChk = 18
             For Each drDetails As DataRow In ds2.Tables(0).Rows
@@ -442,14 +442,14 @@ Public Class IxviBex
                     ' TotalAmount is rebuilt from the running sums on every line rather than
                     ' added to. For example, two lines at one rate with tax 6 and 6 and gross
                     ' 50 and 50 give TaxAmt 12, GrossAmount 100 and TotalAmount 112.
-                    Row1(3) = Format(Val(Row1(1)) + Val(Row1(2)), ErrStr)
+                    Row1(3) = Format(Val(Row1(1)) + Val(Row1(2)), TransPrecisionText)
 
                 Else
                     Row1 = Taxtable_New.NewRow
                     Row1(0) = drDetails("PTax")
                     Row1(1) = drDetails("TotalTax")
                     Row1(2) = drDetails("Gross")
-                    Row1(3) = Format(Val(Row1(1)) + Val(Row1(2)), ErrStr)
+                    Row1(3) = Format(Val(Row1(1)) + Val(Row1(2)), TransPrecisionText)
 
                     Taxtable_New.Rows.Add(Row1)
                 End If
