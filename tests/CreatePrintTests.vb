@@ -64,7 +64,7 @@ Public Class CreatePrintTests
     End Function
 
     <Fact()>
-    Public Sub J1_GrnPrintFillsTheReport()
+    Public Sub GrnPrintFillsTheReport()
         Seed(9101)
         Dim report As RIxviBex = Print(9101)
 
@@ -99,7 +99,7 @@ Public Class CreatePrintTests
     End Sub
 
     <Fact()>
-    Public Sub J2_CopyPrintTitles()
+    Public Sub CopyPrintTitles()
         Seed(9102)
         Assert.Equal(" GRN Copy", Print(9102, "InvoiceCopy").XrLabel2.Text)
         Exec("UPDATE IndentInfo SET TransID = 4 WHERE StoreCode = 9102")
@@ -107,7 +107,7 @@ Public Class CreatePrintTests
     End Sub
 
     <Fact()>
-    Public Sub J3_TempGrnPrintReadsThePendingGrn()
+    Public Sub TempGrnPrintReadsThePendingGrn()
         Seed(9103)
         Exec("INSERT INTO PendingGRNHeader SELECT *, 37 FROM GRNHeader WHERE StoreCode = 9103")
         Exec("INSERT INTO PendingGRNDetail SELECT * FROM GRNDetail WHERE StoreCode = 9103 AND LineNo = 3")
@@ -122,14 +122,14 @@ Public Class CreatePrintTests
     End Sub
 
     <Fact()>
-    Public Sub J4_PurchaseReturnPrint()
+    Public Sub PurchaseReturnPrint()
         Seed(9104)
         Exec("UPDATE IndentInfo SET TransID = 4 WHERE StoreCode = 9104")
         Assert.Equal("Purchase Return", Print(9104).XrLabel2.Text)
     End Sub
 
     <Fact()>
-    Public Sub J5_CancelledGrnOverridesEveryTitle()
+    Public Sub CancelledGrnOverridesEveryTitle()
         Seed(9105)
         Exec("UPDATE GRNHeader SET TransactionValidity = 1 WHERE StoreCode = 9105")
         Assert.Equal(" GRN-Cancelled", Print(9105).XrLabel2.Text)
@@ -137,7 +137,7 @@ Public Class CreatePrintTests
     End Sub
 
     <Fact()>
-    Public Sub J6_FailuresCarryTheErrChkStage()
+    Public Sub FailuresCarryTheErrChkStage()
         Seed(9106)
         Assert.Contains("ErrChk", Assert.Throws(Of ApplicationException)(Sub() Print(9106, number:=2)).Message)
         Exec("DELETE FROM Supplier WHERE SupplierCode = 'S9106'")
